@@ -1,7 +1,5 @@
 ' Runs Aviation tool through its own start (My.Application shows Form1) and tests each job on the
 ' running form. Prints "N passed, N failed" and exits non-zero when a test fails.
-Imports System.Windows.Forms
-Imports aviation_tool
 
 Module Tests
     Private passed, failed As Integer
