@@ -30,10 +30,10 @@ Public Class Form1
     'Magasság slim calculations
     Private Sub mag_feet_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mag_feet.TextChanged
         Dim feets As Double
-        ' Val reads only the leading number and uses "." as the decimal point whatever the locale.
-        ' So "12abc" gives 12, and empty or non-numeric text gives 0, which then shows as 0 in
-        ' every other box.
-        feets = Val(mag_feet.Text)
+        ' Val reads only the leading number and takes only "." as the decimal point, so the locale's
+        ' decimal separator, which CStr writes below, becomes "." first. So "12abc" gives 12, and
+        ' empty or non-numeric text gives 0, which then shows as 0 in every other box.
+        feets = Val(mag_feet.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         ' Only the box the user is typing in may convert. Writing the other boxes below fires
         ' their TextChanged too, and without this check each would convert back and overwrite the
         ' others in an endless chain. Val runs first, but its result goes unused when the box is
@@ -79,7 +79,7 @@ Public Class Form1
     End Sub
     Private Sub mag_meter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mag_meter.TextChanged
         Dim meters As Double
-        meters = Val(mag_meter.Text)
+        meters = Val(mag_meter.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If mag_meter.Focused = False Then Exit Sub
         If meters < 10 Then
             Dim feets, hectometers, flightlevels, angels As Double
@@ -117,7 +117,7 @@ Public Class Form1
     End Sub
     Private Sub mag_hecto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mag_hecto.TextChanged
         Dim hectometers As Double
-        hectometers = Val(mag_hecto.Text)
+        hectometers = Val(mag_hecto.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If mag_hecto.Focused = False Then Exit Sub
         Dim feets, meters, flightlevels, angels As Double
         ' There are 0.003048 hm per foot, so 1 hm gives 328.08 ft, 100 m, FL 3.28 and 0.33 angels.
@@ -132,7 +132,7 @@ Public Class Form1
     End Sub
     Private Sub mag_flightlevel_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mag_flightlevel.TextChanged
         Dim flightlevels As Double
-        flightlevels = Val(mag_flightlevel.Text)
+        flightlevels = Val(mag_flightlevel.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If mag_flightlevel.Focused = False Then Exit Sub
         Dim feets, meters, hectometers, angels As Double
         ' Dividing by 0.01 multiplies by 100, so FL 350 gives 35000 ft and 10668 m.
@@ -147,7 +147,7 @@ Public Class Form1
     End Sub
     Private Sub mag_angel_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mag_angel.TextChanged
         Dim angels As Double
-        angels = Val(mag_angel.Text)
+        angels = Val(mag_angel.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If mag_angel.Focused = False Then Exit Sub
         Dim feets, meters, hectometers, flightlevels As Double
         ' Dividing by 0.001 multiplies by 1000, and there are ten flight levels per angel. So 5
@@ -165,7 +165,7 @@ Public Class Form1
     'Távolság Slim calculations
     Private Sub tav_miles_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tav_miles.TextChanged
         Dim miles As Double
-        miles = Val(tav_miles.Text)
+        miles = Val(tav_miles.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If tav_miles.Focused = False Then Exit Sub
         Dim km, statute As Double
         ' There are 0.5399 NM per km and 1.150779 statute miles per NM. Example: 1 NM gives 1.85
@@ -177,7 +177,7 @@ Public Class Form1
     End Sub
     Private Sub tav_km_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tav_km.TextChanged
         Dim km As Double
-        km = Val(tav_km.Text)
+        km = Val(tav_km.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If tav_km.Focused = False Then Exit Sub
         Dim miles, statute As Double
         ' There are 1.852 km per NM and 1.609344 km per statute mile, so 10 km gives 5.4 NM and
@@ -189,7 +189,7 @@ Public Class Form1
     End Sub
     Private Sub tav_statute_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tav_statute.TextChanged
         Dim statute As Double
-        statute = Val(tav_statute.Text)
+        statute = Val(tav_statute.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If tav_statute.Focused = False Then Exit Sub
         Dim miles, km As Double
         ' Example: 1 statute mile gives 0.87 NM and 1.61 km.
@@ -202,7 +202,7 @@ Public Class Form1
     'Sebességi slim calculations
     Private Sub seb_knots_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles seb_knots.TextChanged
         Dim knots As Double
-        knots = Val(seb_knots.Text)
+        knots = Val(seb_knots.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If seb_knots.Focused = False Then Exit Sub
         If knots < 10 Then
             Dim mach, kmh As Double
@@ -229,7 +229,7 @@ Public Class Form1
     End Sub
     Private Sub seb_mach_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles seb_mach.TextChanged
         Dim mach As Double
-        mach = Val(seb_mach.Text)
+        mach = Val(seb_mach.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If seb_mach.Focused = False Then Exit Sub
         Dim knots, kmh As Double
         ' Example: Mach 0.8 gives 529.18 kt and 980.04 km/h.
@@ -240,7 +240,7 @@ Public Class Form1
     End Sub
     Private Sub seb_kmh_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles seb_kmh.TextChanged
         Dim kmh As Double
-        kmh = Val(seb_kmh.Text)
+        kmh = Val(seb_kmh.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If seb_kmh.Focused = False Then Exit Sub
         If kmh < 10 Then
             Dim knots, mach As Double
@@ -267,7 +267,7 @@ Public Class Form1
     'Nyomás slim calculations
     Private Sub nyom_hgmm_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nyom_hgmm.TextChanged
         Dim hgmm As Double
-        hgmm = Val(nyom_hgmm.Text)
+        hgmm = Val(nyom_hgmm.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If nyom_hgmm.Focused = False Then Exit Sub
         Dim hginch, millibar As Double
         ' Example: 760 mmHg gives 29.92 inHg and 1013.23 mbar.
@@ -278,7 +278,7 @@ Public Class Form1
     End Sub
     Private Sub nyom_hginch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nyom_hginch.TextChanged
         Dim hginch As Double
-        hginch = Val(nyom_hginch.Text)
+        hginch = Val(nyom_hginch.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If nyom_hginch.Focused = False Then Exit Sub
         Dim hgmm, millibar As Double
         hgmm = Math.Round(hginch * 25.4, 2)
@@ -289,7 +289,7 @@ Public Class Form1
     End Sub
     Private Sub nyom_millibar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nyom_millibar.TextChanged
         Dim millibar As Double
-        millibar = Val(nyom_millibar.Text)
+        millibar = Val(nyom_millibar.Text.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         If nyom_millibar.Focused = False Then Exit Sub
         Dim hgmm, hginch As Double
         ' Example: 1013.25 mbar gives 760.01 mmHg and 29.92 inHg.

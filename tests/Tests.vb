@@ -77,6 +77,10 @@ Module Tests
         Converts(f.mag_hecto, "1", {f.mag_feet, f.mag_meter, f.mag_flightlevel, f.mag_angel}, {"328.08", "100", "3.28", "0.33"})
         Converts(f.mag_flightlevel, "350", {f.mag_feet, f.mag_meter, f.mag_hecto, f.mag_angel}, {"35000", "10668", "106.68", "35"})
         Converts(f.mag_angel, "5", {f.mag_feet, f.mag_meter, f.mag_hecto, f.mag_flightlevel}, {"5000", "1524", "15.24", "50"})
+        ' Where the decimal separator is a comma, typed and written numbers both use it.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hu-HU")
+        Converts(f.mag_feet, "1,5", {f.mag_meter, f.mag_hecto}, {"0,46", "0,0046"})
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
     End Sub
 
     Private Sub DistanceTab()
