@@ -321,12 +321,18 @@ Public Class Form1
 
     Private Sub CreditsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreditsToolStripMenuItem.Click
         ' Form2 is the default instance, so repeated clicks reuse the same window while it stays
-        ' open and replace its text. The relative path resolves against the current working
-        ' directory, and a missing file throws here after Form2 is already showing.
+        ' open and replace its text. The file is read from the program's own folder, and a missing
+        ' one is named in Form2, which is already showing.
         Form2.Show()
         Dim all_string As String = ""
         Dim row As String = ""
-        Dim objReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(".\credits.txt")
+        Dim objReader As System.IO.StreamReader
+        Try
+            objReader = My.Computer.FileSystem.OpenTextFileReader(IO.Path.Combine(My.Application.Info.DirectoryPath, "credits.txt"))
+        Catch ex As IO.FileNotFoundException
+            Form2.TextBox1.Text = ex.Message
+            Exit Sub
+        End Try
         Do While objReader.EndOfStream = False
             row = objReader.ReadLine()
             ' NewLine is CR+LF, which a multiline TextBox needs to break lines. The result keeps a
@@ -341,7 +347,13 @@ Public Class Form1
         Form2.Show()
         Dim all_string As String = ""
         Dim row As String = ""
-        Dim objReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(".\links.txt")
+        Dim objReader As System.IO.StreamReader
+        Try
+            objReader = My.Computer.FileSystem.OpenTextFileReader(IO.Path.Combine(My.Application.Info.DirectoryPath, "links.txt"))
+        Catch ex As IO.FileNotFoundException
+            Form2.TextBox1.Text = ex.Message
+            Exit Sub
+        End Try
         Do While objReader.EndOfStream = False
             row = objReader.ReadLine()
             all_string = all_string + row + ControlChars.NewLine
@@ -354,7 +366,13 @@ Public Class Form1
         Form2.Show()
         Dim all_string As String = ""
         Dim row As String = ""
-        Dim objReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(".\license.txt")
+        Dim objReader As System.IO.StreamReader
+        Try
+            objReader = My.Computer.FileSystem.OpenTextFileReader(IO.Path.Combine(My.Application.Info.DirectoryPath, "license.txt"))
+        Catch ex As IO.FileNotFoundException
+            Form2.TextBox1.Text = ex.Message
+            Exit Sub
+        End Try
         Do While objReader.EndOfStream = False
             row = objReader.ReadLine()
             all_string = all_string + row + ControlChars.NewLine
@@ -367,7 +385,13 @@ Public Class Form1
         Form2.Show()
         Dim all_string As String = ""
         Dim row As String = ""
-        Dim objReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(".\readme.txt")
+        Dim objReader As System.IO.StreamReader
+        Try
+            objReader = My.Computer.FileSystem.OpenTextFileReader(IO.Path.Combine(My.Application.Info.DirectoryPath, "readme.txt"))
+        Catch ex As IO.FileNotFoundException
+            Form2.TextBox1.Text = ex.Message
+            Exit Sub
+        End Try
         Do While objReader.EndOfStream = False
             row = objReader.ReadLine()
             all_string = all_string + row + ControlChars.NewLine
@@ -380,7 +404,13 @@ Public Class Form1
         Form2.Show()
         Dim all_string As String = ""
         Dim row As String = ""
-        Dim objReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(".\about.txt")
+        Dim objReader As System.IO.StreamReader
+        Try
+            objReader = My.Computer.FileSystem.OpenTextFileReader(IO.Path.Combine(My.Application.Info.DirectoryPath, "about.txt"))
+        Catch ex As IO.FileNotFoundException
+            Form2.TextBox1.Text = ex.Message
+            Exit Sub
+        End Try
         Do While objReader.EndOfStream = False
             row = objReader.ReadLine()
             all_string = all_string + row + ControlChars.NewLine

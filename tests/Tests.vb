@@ -146,6 +146,20 @@ Module Tests
             Check(items(i).Name & " shows " & files(i), expected, CType(form2.Controls("TextBox1"), TextBox).Text)
             Check(items(i).Name & " reuses the open Form2", "True", CStr(form2 Is first))
         Next
+        ' The texts are read from the program's folder whatever the working folder, and a missing
+        ' one is named in Form2 instead of leaving it empty.
+        Dim folder As String = Environment.CurrentDirectory
+        Try
+            Environment.CurrentDirectory = IO.Path.GetTempPath()
+            f.CreditsToolStripMenuItem.PerformClick()
+            Check("Credits from another working folder", IO.File.ReadAllLines(IO.Path.Combine(folder, "credits.txt"))(0), first.Controls("TextBox1").Text.Split(ControlChars.Cr)(0))
+            IO.File.Move(IO.Path.Combine(folder, "links.txt"), IO.Path.Combine(folder, "links.bak"))
+            f.LinksToolStripMenuItem.PerformClick()
+            Check("Links without links.txt", "True", CStr(first.Controls("TextBox1").Text.Contains("links.txt")))
+        Finally
+            Environment.CurrentDirectory = folder
+            If IO.File.Exists("links.bak") Then IO.File.Move("links.bak", "links.txt")
+        End Try
     End Sub
 
     Private Sub ExitCloses()
