@@ -310,9 +310,7 @@ Public Class Form1
         ' The designer's Label1.Text = "Date" fires this at startup, and the handler replaces it
         ' with today's date. Setting the label to the text it already has raises no further event,
         ' so this does not loop. CStr of a midnight Date prints only the date part.
-        Dim datum As Date
-        datum = Date.Today
-        Label1.Text = CStr(datum)
+        Label1.Text = CStr(Date.Today)
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
