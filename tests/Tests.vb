@@ -1,4 +1,4 @@
-' Runs Aviation tool through its own start (My.Application shows Form1) and tests each job on the
+' Runs Aviation tool through its own start (My.Application shows Form1) and tests what it does on the
 ' running form. Prints "N passed, N failed" and exits non-zero when a test fails.
 
 Module Tests
